@@ -1,0 +1,60 @@
+Imports System.Drawing.Drawing2D
+Module M_2共通
+    ''' <summary>
+    ''' Opens on RedValue, GreenValue and BlueValue; cancel sets EndFG and leaves MyColor unchanged.
+    ''' </summary>
+    Public Sub GetColor()
+        EndFG = False
+        CD.Color = Color.FromArgb(RedValue, GreenValue, BlueValue)
+        CD.FullOpen = True
+        CD.AnyColor = True
+        If CD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            MyColor = CD.Color
+        Else
+            EndFG = True
+        End If
+        CD.Dispose()
+    End Sub
+    Public Sub GetFonts()
+        AllFonts = IFC.Families
+        ComboArray.Clear()
+        ParentTop = 0
+        For Each I1 As FontFamily In AllFonts
+            ' A Font built with the default style throws for families without Regular, so those
+            ' are skipped.
+            If I1.IsStyleAvailable(FontStyle.Regular) Then
+                ' Created only to read its name.
+                Dim I2 = New Font(I1, 8)
+                ComboArray.Add(I2.Name)
+                I2.Dispose()
+            End If
+        Next
+    End Sub
+    Public Sub SaveAct()
+        With SaveFD
+            .Title = "保存先を決めてください"
+            .FileName = ""
+            .RestoreDirectory = True
+            ' FilterIndex is 1-based: 1 JPEG, 2 PNG, 3 GIF, 4 BMP.
+            .Filter = "JPGファイル(*.jpeg)|*.jpeg"
+            .Filter += "|PNGファイル(*.png)|*.png"
+            .Filter += "|GIFファイル(*.gif)|*.gif"
+            .Filter += "|BMPファイル(*.bmp)|*.bmp"
+            ' On cancel MyFile keeps its previous value.
+            If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                '別名で保存
+                On Error Resume Next
+                MyFile = .FileName
+                If Err.Number <> 0 Then
+                    MsgBox("エラーが発生しました" & vbCrLf & vbCrLf & Err.Description, MsgBoxStyle.Exclamation, "エラー報告")
+                    MyFile = ""
+                    ' エラー処理を終了する
+                    On Error GoTo 0
+                    Exit Sub
+                End If
+                On Error GoTo 0
+            End If
+        End With
+        SaveFD.Dispose()
+    End Sub
+End Module
