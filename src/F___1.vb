@@ -266,10 +266,18 @@ Public Class F_設定1
             ' text is stored, not the fallback labels.
             .TitleVal = Text_タイトル.Text
             .MakerVal = Text_作成者名.Text
-            .AVal = Text_A点.Text
-            .BVal = Text_B点.Text
-            .CVal = Text_C点.Text
-            .DVal = Text_D点.Text
+            ' Saved under the names that DispSettingDataForCtrl reads for this MakeType.
+            Select Case MakeType
+                Case "十字"
+                    .AVal = Text_A点.Text
+                    .BVal = Text_B点.Text
+                    .CVal = Text_C点.Text
+                    .DVal = Text_D点.Text
+                Case "散布図"
+                    .AVal2 = Text_A点.Text
+                    .DVal2 = Text_D点.Text
+            End Select
+            .FontName = Combo_フォント.Text
             .TitleFS1 = NumUD_タイトル.Value
             .SakuseisyaFS1 = NumUD_作成者名.Value
             .KaitouFS1 = NumUD_回答者名.Value
@@ -322,6 +330,8 @@ Public Class F_設定1
         ' This reloads the last saved values over the display tab. It does not touch the image tab
         ' or the colours.
         DispSettingDataForCtrl()
+        ' Cleared so that the next Load shows the image tab and the colours again.
+        Str1 = ""
     End Sub
 
     Sub DispSettingDataForCtrl()
