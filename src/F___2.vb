@@ -513,6 +513,7 @@ Public Class F_設定2
             '現在入力されているテキストボックス内の値取得
             .TitleVal2 = Text_タイトル.Text
             .MakerVal = Text_作成者名.Text
+            .FontName = Combo_フォント.Text
 
             'フォームに入力されているサイズの取得
             .TitleFS2 = NumUD_タイトル.Value
@@ -589,6 +590,8 @@ Public Class F_設定2
             ' are.
             Str1 = "OnlyDisp"
             DispSettingDataForCtrl()
+            ' Cleared so that the next Load shows the image tab and the colours again.
+            Str1 = ""
         End If
 
         'パネル内部の文字をすべて「無し」に
