@@ -47,7 +47,9 @@ Public Class F_作成前確認
             Lab1.Visible = False
             Lab1.BackColor = Colors(1)
 
-            If MakeType = "十字" Or MakeType = "散布図" Then
+            ' The title, author and respondent labels (0 to 2) take their size and colour in
+            ' every mode; the A-D labels only in the cross and scatter modes.
+            If MakeType = "十字" Or MakeType = "散布図" Or LabIndex <= 2 Then
                 Lab1.Font = New Font(FontName, FontSizes(ParentTop))
                 Lab1.ForeColor = Colors(2)
 
