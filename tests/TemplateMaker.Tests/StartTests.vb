@@ -12,9 +12,22 @@ Public Class StartTests
                                       folderMade = IO.Directory.Exists(DataPath)
                                       opened.Close()
                                   End Sub)
-                       TemplateMaker.My.MyProject.Application.Run(New String() {})
+                       Program.Application.Run(New String() {})
                        Assert.IsType(Of F_メイン)(opened)
                        Assert.True(folderMade)
                    End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheStatusBarLinkOpensTheDeveloperNotes()
+        OnUiThread(
+            Sub()
+                Program.Forms.F_メイン.Show()
+                ' Mono cannot open an address (see the README): Process.Start throws.
+                Dim failure = Record.Exception(Sub() Program.Forms.F_メイン.TSSLab_リンク.PerformClick())
+                Assert.IsType(Of ComponentModel.Win32Exception)(failure)
+                Assert.Contains("System.Diagnostics.Process.Start", failure.StackTrace)
+                Assert.Contains("TSSLab_リンク_Click", failure.StackTrace)
+            End Sub)
     End Sub
 End Class
