@@ -27,6 +27,7 @@ Public Class F_作成前確認
                 ' mid-loop.
                 Ctrl1 = Pict_画像.Controls(StrBox(J))
                 Pict_画像.Controls.Remove(Ctrl1)
+                Ctrl1.Dispose()
             Next
         End If
 
@@ -170,6 +171,7 @@ Public Class F_作成前確認
                 End If
             Next
 
+            Pen1.Dispose()
             Pen1 = New Pen(Colors(3), SenWeight)
 
             ' The frame starts 10 past the A label and 10 below the C label. Without those labels
@@ -186,11 +188,11 @@ Public Class F_作成前確認
                 If Lab_D点.Visible = True Then ParentTop = Lab_D点.Top - 10 - Pos_Y
                 If Lab_D点.Visible = False Then
                     If Lab_作成者.Visible = True Then ParentTop = Lab_作成者.Top - 10 - Pos_Y
-                    If Lab_作成者.Visible = False Then ParentTop = Tate - 40
+                    If Lab_作成者.Visible = False Then ParentTop = Tate - 40 - Pos_Y
                 End If
 
                 If Lab_B点.Visible = True Then CenterOffset = Lab_B点.Left - 10 - Pos_X
-                If Lab_B点.Visible = False Then CenterOffset = Pict_画像.Width - 40
+                If Lab_B点.Visible = False Then CenterOffset = Pict_画像.Width - 40 - Pos_X
 
                 ' Here CenterOffset and ParentTop are width and height measured from Pos_X and
                 ' Pos_Y. The cross lines below recompute them as absolute end coordinates.
@@ -198,6 +200,7 @@ Public Class F_作成前確認
 
                 'やや小さめの十文字
                 If CrossWeight > 0 Then
+                    Pen1.Dispose()
                     Pen1 = New Pen(Colors(3), CrossWeight)
                     ' This is the frame's horizontal centre. With Pos_X 70 and width 400, it gives
                     ' (70 + 470) / 2 = 270.
@@ -333,8 +336,11 @@ Public Class F_作成前確認
             .Height = 329
             .Dock = DockStyle.Fill
         End With
-        BMP.Save(MyFile)
-        BMP.Dispose()
+        Try
+            BMP.Save(MyFile)
+        Finally
+            BMP.Dispose()
+        End Try
         ' Process.Start opens the saved image with its associated program.
         Start(MyFile)
     End Sub

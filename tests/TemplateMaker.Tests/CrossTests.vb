@@ -85,24 +85,25 @@ Public Class CrossTests
     End Sub
 
     <Fact>
-    Sub WithoutTheACAndDLabelsAndTheAuthorTheFrameAndCrossKeepFixedMargins()
+    Sub WithoutTheAToDLabelsAndTheAuthorTheFrameAndCrossKeepFixedMargins()
         OnUiThread(
             Sub()
                 OpenTemplate(Function(m) m.Bt_テンプレ十字)
                 Dim f = Program.Forms.F_設定1
-                f.Chk_タイトル.Checked = True : f.Chk_回答者名.Checked = True : f.Chk_B点.Checked = True
-                f.Chk_A点.Checked = False : f.Chk_C点.Checked = False : f.Chk_D点.Checked = False : f.Chk_作成者名.Checked = False
+                f.Chk_タイトル.Checked = True : f.Chk_回答者名.Checked = True
+                f.Chk_A点.Checked = False : f.Chk_B点.Checked = False : f.Chk_C点.Checked = False : f.Chk_D点.Checked = False : f.Chk_作成者名.Checked = False
                 f.Chk_十字.Checked = True
                 f.NumUD_縦.Value = 500 : f.NumUD_横.Value = 600
                 f.Bt_線色.BackColor = Color.Red
                 With Preview(f.Bt_作成前確認)
-                    Assert.False(.Lab_A点.Visible Or .Lab_C点.Visible Or .Lab_D点.Visible Or .Lab_作成者.Visible)
-                    Dim left = 40, top = .Lab_回答者.Top + 40, right = .Lab_B点.Left - 10
+                    Assert.False(.Lab_A点.Visible Or .Lab_B点.Visible Or .Lab_C点.Visible Or .Lab_D点.Visible Or .Lab_作成者.Visible)
+                    Dim left = 40, top = .Lab_回答者.Top + 40, right = 600 - 40
                     Dim middleX = (left + right) \ 2
                     Dim image = .Pict_画像.Image
                     Assert.True(LineAt(image, left, top + 20) And LineAt(image, left + 20, top))
                     Assert.True(LineAt(image, right, top + 20))
-                    ' Without D and the author the cross ends 40 above the bottom.
+                    ' Without D and the author the frame and the cross end 40 above the bottom.
+                    Assert.True(LineAt(image, left + 20, 500 - 40), "frame bottom")
                     Assert.True(LineAt(image, middleX, 500 - 42))
                     Assert.False(LineAt(image, middleX, 500 - 35))
                     Assert.True(LineAt(image, left + 20, (top + 500 - 40) \ 2))
