@@ -147,7 +147,11 @@ Public Class F_設定2
                 'タイトルボックスを最上部とし、キーにより移動→一番下の書き込みボックス
                 '　一番下の書き込みボックスから移動（↓）→作成者名ボックス
                 If e.KeyCode = Keys.Up Then '上キーが押された場合
-                    Panel_書き込み内容.Controls(Str1).Select() 'パネル下最後のテキストを選択
+                    If Panel_書き込み内容.Controls.ContainsKey(Str1) Then
+                        Panel_書き込み内容.Controls(Str1).Select() 'パネル下最後のテキストを選択
+                    Else
+                        Text_作成者名.Select()  '書き込みボックスが無い場合は作成者名を選択
+                    End If
                 End If
 
                 If e.KeyCode = Keys.Down Then   '下キーが押された場合
@@ -732,7 +736,6 @@ Retry:
                        & "_" & Format(IntBox(1), "00")
             Else
                 Str2 = "Text_作成者名" '作成者名へ移動
-                GoTo Retry
             End If
         End If
 

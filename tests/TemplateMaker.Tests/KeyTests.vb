@@ -38,6 +38,13 @@ Public Class KeyTests
                 Assert.Same(boxes("Text_書き込み内容_01_02"), frame.ActiveControl)
                 PressKey(boxes("Text_書き込み内容_01_02"), Keys.Up)
                 Assert.Same(boxes("Text_書き込み内容_01_01"), frame.ActiveControl)
+
+                ' An image lower than one cell leaves no rows and no boxes: Up from the title wraps to the author box.
+                frame.NumUD_縦.Value = 100
+                Assert.Equal(0, boxes.Count)
+                frame.Text_タイトル.Select()
+                PressKey(frame.Text_タイトル, Keys.Up)
+                Assert.Same(frame.Text_作成者名, frame.ActiveControl)
             End Sub)
     End Sub
 End Class
