@@ -10,18 +10,18 @@ Public Class F_作成前確認
         ' StrBox stays one slot longer than the names found, and the extra slot is trimmed below.
         ' These are the box labels created by a previous Activated run.
         ReDim StrBox(0)
-        ParentTop = 0
+        Int1 = 0
         For Each Ctrl1 As Control In Pict_画像.Controls
             If Ctrl1.Name Like "Lab_書き込み内容_*" Then
-                StrBox(ParentTop) = Ctrl1.Name
-                ParentTop += 1
-                ReDim Preserve StrBox(ParentTop)
+                StrBox(Int1) = Ctrl1.Name
+                Int1 += 1
+                ReDim Preserve StrBox(Int1)
             End If
         Next
-        If ParentTop > 0 Then
-            ParentTop -= 1
-            ReDim Preserve StrBox(ParentTop)
-            For J As Integer = 0 To ParentTop
+        If Int1 > 0 Then
+            Int1 -= 1
+            ReDim Preserve StrBox(Int1)
+            For J As Integer = 0 To Int1
                 ' Labels are first collected by name and removed in a second loop, because
                 ' removing from Pict_画像.Controls while enumerating it would change the collection
                 ' mid-loop.
@@ -42,7 +42,7 @@ Public Class F_作成前確認
             If LabIndex = 4 Then Lab1 = Lab_B点
             If LabIndex = 5 Then Lab1 = Lab_C点
             If LabIndex = 6 Then Lab1 = Lab_D点
-            ParentTop = LabIndex
+            Int1 = LabIndex
 
             Lab1.Text = ""
             Lab1.Visible = False
@@ -51,7 +51,7 @@ Public Class F_作成前確認
             ' The title, author and respondent labels (0 to 2) take their size and colour in
             ' every mode; the A-D labels only in the cross and scatter modes.
             If MakeType = "十字" Or MakeType = "散布図" Or LabIndex <= 2 Then
-                Lab1.Font = New Font(FontName, FontSizes(ParentTop))
+                Lab1.Font = New Font(FontName, FontSizes(Int1))
                 Lab1.ForeColor = Colors(2)
 
                 If Lab1.Name Like "Lab_*点" Then
@@ -185,18 +185,18 @@ Public Class F_作成前確認
             If MakeType = "十字" Then
                 'やや大きめの四角
 
-                If Lab_D点.Visible = True Then ParentTop = Lab_D点.Top - 10 - Pos_Y
+                If Lab_D点.Visible = True Then Int1 = Lab_D点.Top - 10 - Pos_Y
                 If Lab_D点.Visible = False Then
-                    If Lab_作成者.Visible = True Then ParentTop = Lab_作成者.Top - 10 - Pos_Y
-                    If Lab_作成者.Visible = False Then ParentTop = Tate - 40 - Pos_Y
+                    If Lab_作成者.Visible = True Then Int1 = Lab_作成者.Top - 10 - Pos_Y
+                    If Lab_作成者.Visible = False Then Int1 = Tate - 40 - Pos_Y
                 End If
 
-                If Lab_B点.Visible = True Then CenterOffset = Lab_B点.Left - 10 - Pos_X
-                If Lab_B点.Visible = False Then CenterOffset = Pict_画像.Width - 40 - Pos_X
+                If Lab_B点.Visible = True Then Int2 = Lab_B点.Left - 10 - Pos_X
+                If Lab_B点.Visible = False Then Int2 = Pict_画像.Width - 40 - Pos_X
 
-                ' Here CenterOffset and ParentTop are width and height measured from Pos_X and
+                ' Here Int2 and Int1 are width and height measured from Pos_X and
                 ' Pos_Y. The cross lines below recompute them as absolute end coordinates.
-                g.DrawRectangle(Pen1, Pos_X, Pos_Y, CenterOffset, ParentTop)
+                g.DrawRectangle(Pen1, Pos_X, Pos_Y, Int2, Int1)
 
                 'やや小さめの十文字
                 If CrossWeight > 0 Then
@@ -204,36 +204,36 @@ Public Class F_作成前確認
                     Pen1 = New Pen(Colors(3), CrossWeight)
                     ' This is the frame's horizontal centre. With Pos_X 70 and width 400, it gives
                     ' (70 + 470) / 2 = 270.
-                    Pos_X01 = (Pos_X + Pos_X + CenterOffset) / 2 '横に半分
+                    Pos_X01 = (Pos_X + Pos_X + Int2) / 2 '横に半分
 
-                    If Lab_D点.Visible = True Then ParentTop = Lab_D点.Top - 10
+                    If Lab_D点.Visible = True Then Int1 = Lab_D点.Top - 10
                     If Lab_D点.Visible = False Then
-                        If Lab_作成者.Visible = True Then ParentTop = Lab_作成者.Top - 10
-                        If Lab_作成者.Visible = False Then ParentTop = Tate - 40
+                        If Lab_作成者.Visible = True Then Int1 = Lab_作成者.Top - 10
+                        If Lab_作成者.Visible = False Then Int1 = Tate - 40
                     End If
 
-                    g.DrawLine(Pen1, Pos_X01, Pos_Y, Pos_X01, ParentTop)
+                    g.DrawLine(Pen1, Pos_X01, Pos_Y, Pos_X01, Int1)
 
-                    Pos_Y01 = (Pos_Y + ParentTop) / 2 '縦に半分
+                    Pos_Y01 = (Pos_Y + Int1) / 2 '縦に半分
 
-                    If Lab_B点.Visible = True Then CenterOffset = Lab_B点.Left - 10
-                    If Lab_B点.Visible = False Then CenterOffset = Pict_画像.Width - 40
+                    If Lab_B点.Visible = True Then Int2 = Lab_B点.Left - 10
+                    If Lab_B点.Visible = False Then Int2 = Pict_画像.Width - 40
 
-                    g.DrawLine(Pen1, Pos_X, Pos_Y01, CenterOffset, Pos_Y01)
+                    g.DrawLine(Pen1, Pos_X, Pos_Y01, Int2, Pos_Y01)
 
                 End If
             ElseIf MakeType = "散布図" Then
-                If Lab_D点.Visible = True Then ParentTop = Lab_D点.Top - 10
+                If Lab_D点.Visible = True Then Int1 = Lab_D点.Top - 10
                 If Lab_D点.Visible = False Then
-                    If Lab_作成者.Visible = True Then ParentTop = Lab_作成者.Top - 10
-                    If Lab_作成者.Visible = False Then ParentTop = Tate - 40
+                    If Lab_作成者.Visible = True Then Int1 = Lab_作成者.Top - 10
+                    If Lab_作成者.Visible = False Then Int1 = Tate - 40
                 End If
 
-                CenterOffset = Pict_画像.Width - 40
+                Int2 = Pict_画像.Width - 40
 
-                g.DrawLine(Pen1, Pos_X, Pos_Y, Pos_X, ParentTop)
+                g.DrawLine(Pen1, Pos_X, Pos_Y, Pos_X, Int1)
 
-                g.DrawLine(Pen1, Pos_X, ParentTop, CenterOffset, ParentTop)
+                g.DrawLine(Pen1, Pos_X, Int1, Int2, Int1)
             End If
 
         Else '文章だった場合
@@ -314,7 +314,7 @@ Public Class F_作成前確認
         If MyFile = "" Then Exit Sub
 
         With Panel_中央
-            ParentTop = .VerticalScroll.Maximum
+            Int1 = .VerticalScroll.Maximum
             Dbl1 = Me.Height
             ' The panel is undocked and the form is stretched to the sheet height, so DrawToBitmap
             ' captures the whole sheet instead of only the visible scroll area. The layout is

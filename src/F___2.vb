@@ -299,23 +299,23 @@ Public Class F_設定2
                 If NumUD_縦.Value = 0 Or NumUD_縦個枠.Value = 0 Then Exit Sub
 
                 '枠選択時のマージンを10として範囲設定
-                ParentTop = CInt(NumUD_縦個枠.Value + NumUD_書き込み欄高さ.Value + 10)
+                Int1 = CInt(NumUD_縦個枠.Value + NumUD_書き込み欄高さ.Value + 10)
 
                 '書き込み欄非表示の場合
                 If Chk_書き込み欄.Checked = False Then
                     ' With the write-in hidden, both its height and the 10 margin come off, so a
                     ' cell is the frame height alone.
-                    ParentTop = CInt(ParentTop - (NumUD_書き込み欄高さ.Value + 10))
+                    Int1 = CInt(Int1 - (NumUD_書き込み欄高さ.Value + 10))
                 End If
 
                 ' Rows that fit are the image height divided by one cell. With the defaults 500 \
                 ' (200 + 200 + 10) = 1, or 500 \ 200 = 2 with the write-in hidden. Integer
                 ' division drops the remainder.
-                ParentTop = CLng(NumUD_縦.Value) \ ParentTop
+                Int1 = CLng(NumUD_縦.Value) \ Int1
 
                 ' If the new Maximum is below the current count, NumericUpDown lowers the Value,
                 ' which raises ValueChanged on the count and rebuilds the write-in boxes.
-                NumUD_縦個数.Maximum = ParentTop
+                NumUD_縦個数.Maximum = Int1
 
             Case "NumUD_横", "NumUD_横個枠"
 
@@ -326,21 +326,21 @@ Public Class F_設定2
                 ' Columns that fit are the width divided by the frame width, e.g. 500 \ 200 = 2. A
                 ' change of 横個枠 also copies into 書き込み欄幅, which is never enabled and only follows
                 ' it.
-                ParentTop = CLng(NumUD_横.Value) \ CLng(NumUD_横個枠.Value)
-                NumUD_横個数.Maximum = ParentTop
+                Int1 = CLng(NumUD_横.Value) \ CLng(NumUD_横個枠.Value)
+                NumUD_横個数.Maximum = Int1
 
                 '選択されたコントロールが「横個枠」の場合、枠下部書き込み欄の幅を連動
                 If NumUD1 Is NumUD_横個枠 Then NumUD_書き込み欄幅.Value = NumUD_横個枠.Value
 
             Case "NumUD_縦個数", "NumUD_横個数"
                 ' Total cell count, e.g. 3 rows × 2 columns = 6.
-                CenterOffset = CInt(NumUD_縦個数.Value * NumUD_横個数.Value)
+                Int2 = CInt(NumUD_縦個数.Value * NumUD_横個数.Value)
 
                 ' Current texts are saved by box name before Clear, so a rebuild keeps what was
                 ' typed. With an empty panel Vals(0) stays empty and the restore step is skipped.
-                ParentTop = Panel_書き込み内容.Controls.Count
+                Int1 = Panel_書き込み内容.Controls.Count
                 ReDim Vals(0)    '書き込み内容で入力していた全情報格納用配列
-                If ParentTop > 0 Then
+                If Int1 > 0 Then
                     GetTextValueFromPanel("Auto")
                 End If
 
@@ -389,9 +389,9 @@ Public Class F_設定2
                 Next
 
                 ' Texts are matched back by name. Cells that no longer exist find no box and keep
-                ' their entry in Vals. ParentTop counts the restored ones.
+                ' their entry in Vals. Int1 counts the restored ones.
                 If Vals(0) <> "" Then
-                    ParentTop = 0
+                    Int1 = 0
                     For J1 = 0 To UBound(Vals)   ' 配列数だけループ
                         TempBox = Split(Vals(J1), "[@]")
                         Ctrls = Panel_書き込み内容.Controls.Find(TempBox(0), True)
@@ -399,7 +399,7 @@ Public Class F_設定2
                             Text1 = CType(Ctrls(0), TextBox)
                             Text1.Text = TempBox(1)
                             Vals(J1) = ""
-                            ParentTop += 1
+                            Int1 += 1
                         End If
                     Next
                 End If
@@ -713,8 +713,8 @@ Public Class F_設定2
 
         '書き込み欄枠左上からの順番にフォーカスを移動
         '現在の位置を取得
-        ParentTop = InStr(6, Str1, "_")
-        Str2 = Mid$(Str1, ParentTop + 1)
+        Int1 = InStr(6, Str1, "_")
+        Str2 = Mid$(Str1, Int1 + 1)
         TempBox = Split(Str2, "_")
         ReDim IntBox(0 To 1)
         IntBox(0) = CInt(TempBox(0))

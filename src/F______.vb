@@ -4,8 +4,8 @@ Public Class F_読み込み中
     ''' </summary>
     Private Sub F_読み込み中_Load(sender As Object, e As EventArgs) Handles Me.Load
         '中央に合わせる
-        ParentTop = F1.Top : CenterOffset = (F1.Height - Me.Height) / 2 : Me.Top = ParentTop + CenterOffset
-        ParentTop = F1.Left : CenterOffset = (F1.Width - Me.Width) / 2 : Me.Left = ParentTop + CenterOffset
+        Int1 = F1.Top : Int2 = (F1.Height - Me.Height) / 2 : Me.Top = Int1 + Int2
+        Int1 = F1.Left : Int2 = (F1.Width - Me.Width) / 2 : Me.Left = Int1 + Int2
     End Sub
     Private Sub F_読み込み中_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' TopMost is only needed for the first show.

@@ -17,9 +17,9 @@ Module M_1変数一覧
     Public IFC As New Drawing.Text.InstalledFontCollection           'インストールされているフォント用の情報集積場所
     Public ComboArray As New ArrayList            'フォント名を入れるところ
     ''' <summary>
-    ''' Shared scratch values; the loading form reuses ParentTop for both top and left.
+    ''' Shared scratch values; the loading form reuses Int1 for both top and left.
     ''' </summary>
-    Public ParentTop As Integer, CenterOffset As Integer, K As Integer        '使い捨て
+    Public Int1 As Integer, Int2 As Integer, K As Integer        '使い捨て
     Public RedValue As Integer, GreenValue As Integer, BlueValue As Integer, IntBox() As Integer     '色情報
     Public Tate As Integer, Yoko As Integer                     '高さと幅の情報
     Public SenWeight As Integer, CrossWeight As Integer         '1マス1字で線の太さ(SenWeight)と縦幅(TateNum(自動計算))

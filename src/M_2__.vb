@@ -18,7 +18,7 @@ Module M_2共通
     Public Sub GetFonts()
         AllFonts = IFC.Families
         ComboArray.Clear()
-        ParentTop = 0
+        Int1 = 0
         For Each I1 As FontFamily In AllFonts
             ' A Font built with the default style throws for families without Regular, so those
             ' are skipped.
