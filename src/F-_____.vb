@@ -42,7 +42,6 @@ Public Class F_作成前確認
             If LabIndex = 4 Then Lab1 = Lab_B点
             If LabIndex = 5 Then Lab1 = Lab_C点
             If LabIndex = 6 Then Lab1 = Lab_D点
-            Int1 = LabIndex
 
             Lab1.Text = ""
             Lab1.Visible = False
@@ -51,7 +50,7 @@ Public Class F_作成前確認
             ' The title, author and respondent labels (0 to 2) take their size and colour in
             ' every mode; the A-D labels only in the cross and scatter modes.
             If MakeType = "十字" Or MakeType = "散布図" Or LabIndex <= 2 Then
-                Lab1.Font = New Font(FontName, FontSizes(Int1))
+                Lab1.Font = New Font(FontName, FontSizes(LabIndex))
                 Lab1.ForeColor = Colors(2)
 
                 If Lab1.Name Like "Lab_*点" Then
@@ -314,7 +313,6 @@ Public Class F_作成前確認
         If MyFile = "" Then Exit Sub
 
         With Panel_中央
-            Int1 = .VerticalScroll.Maximum
             Dbl1 = Me.Height
             ' The panel is undocked and the form is stretched to the sheet height, so DrawToBitmap
             ' captures the whole sheet instead of only the visible scroll area. The layout is
