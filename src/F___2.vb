@@ -563,16 +563,15 @@ Public Class F_設定2
     '---------------------------------------------------------------------
     Private Sub Bt_初期化_Click(sender As Object, e As EventArgs) Handles Bt_初期化.Click
 
-        ' The MsgBox result is kept as text, and VB converts it back when comparing: 2 is Cancel,
-        ' 6 is Yes, 7 is No.
+        ' The MsgBox result is kept as text, and VB converts it back when comparing.
         Str1 = CStr(MsgBox("完全初期化する場合は「はい」を、" & vbCrLf _
                            & "前回設定で初期化する場合は「いいえ」を押下してください" _
                  & vbCrLf & vbCrLf & "（書き込み欄の値は全て空になります）", vbYesNoCancel, "【確認】"))
 
-        If Str1 = 2 Then Exit Sub  'キャンセル押下
+        If Str1 = vbCancel Then Exit Sub  'キャンセル押下
 
         '全初期化する場合
-        If Str1 = 6 Then
+        If Str1 = vbYes Then
             ' Only controls placed directly on the tab are reset here, to 10, the designer value.
             ' The write-in boxes in the panel are cleared below.
             For Each Ctrl1 As Control In TabP_表示情報.Controls
