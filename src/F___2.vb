@@ -721,7 +721,6 @@ Public Class F_設定2
 
         '一つ前のnumに移る　１－１の場合１－０へ
         On Error Resume Next
-Retry:
         IntBox(1) -= 1
 
         If IntBox(1) <> 0 Then
