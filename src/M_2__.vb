@@ -19,14 +19,11 @@ Module M_2共通
         AllFonts = IFC.Families
         ComboArray.Clear()
         Int1 = 0
-        For Each I1 As FontFamily In AllFonts
+        For Each Family1 As FontFamily In AllFonts
             ' A Font built with the default style throws for families without Regular, so those
             ' are skipped.
-            If I1.IsStyleAvailable(FontStyle.Regular) Then
-                ' Created only to read its name.
-                Dim I2 = New Font(I1, 8)
-                ComboArray.Add(I2.Name)
-                I2.Dispose()
+            If Family1.IsStyleAvailable(FontStyle.Regular) Then
+                ComboArray.Add(Family1.Name)
             End If
         Next
     End Sub
