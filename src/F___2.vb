@@ -333,9 +333,6 @@ Public Class F_設定2
                 If NumUD1 Is NumUD_横個枠 Then NumUD_書き込み欄幅.Value = NumUD_横個枠.Value
 
             Case "NumUD_縦個数", "NumUD_横個数"
-                ' Total cell count, e.g. 3 rows × 2 columns = 6.
-                Int2 = CInt(NumUD_縦個数.Value * NumUD_横個数.Value)
-
                 ' Current texts are saved by box name before Clear, so a rebuild keeps what was
                 ' typed. With an empty panel Vals(0) stays empty and the restore step is skipped.
                 Int1 = Panel_書き込み内容.Controls.Count
