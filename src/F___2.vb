@@ -386,9 +386,8 @@ Public Class F_設定2
                 Next
 
                 ' Texts are matched back by name. Cells that no longer exist find no box and keep
-                ' their entry in Vals. Int1 counts the restored ones.
+                ' their entry in Vals.
                 If Vals(0) <> "" Then
-                    Int1 = 0
                     For J1 = 0 To UBound(Vals)   ' 配列数だけループ
                         TempBox = Split(Vals(J1), "[@]")
                         Ctrls = Panel_書き込み内容.Controls.Find(TempBox(0), True)
@@ -396,7 +395,6 @@ Public Class F_設定2
                             Text1 = CType(Ctrls(0), TextBox)
                             Text1.Text = TempBox(1)
                             Vals(J1) = ""
-                            Int1 += 1
                         End If
                     Next
                 End If

@@ -18,10 +18,8 @@ Module M_2共通
     Public Sub GetFonts()
         AllFonts = IFC.Families
         ComboArray.Clear()
-        Int1 = 0
         For Each Family1 As FontFamily In AllFonts
-            ' A Font built with the default style throws for families without Regular, so those
-            ' are skipped.
+            ' Families without a Regular style are skipped.
             If Family1.IsStyleAvailable(FontStyle.Regular) Then
                 ComboArray.Add(Family1.Name)
             End If
